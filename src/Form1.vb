@@ -44,10 +44,8 @@ Public Class Form1
     Sub Num_Go()
 
         If CheckBox_num1keta.Checked Then
-            ' These patterns consume one neighbour on each side, so a digit at the very start or
-            ' end of the text never matches, and in "a1b2c" only the 1 does because the b is used
-            ' up.
-            Dim re As New Regex("[^0-9][0-9][^0-9]")
+            ' These patterns check the neighbours on each side without consuming them.
+            Dim re As New Regex("(?<![0-9])[0-9](?![0-9])")
             If CheckBox_num1guru.Checked Then
                 TextBox2.Text = re.Replace(TextBox2.Text, AddressOf myReplacerWideGururin)
             Else
@@ -55,7 +53,7 @@ Public Class Form1
             End If
         Else
             If CheckBox_num1guru.Checked Then
-                Dim re As New Regex("[^0-9][0-9][^0-9]")
+                Dim re As New Regex("(?<![0-9])[0-9](?![0-9])")
                 TextBox2.Text = re.Replace(TextBox2.Text, AddressOf myReplacerGururin)
             End If
         End If
@@ -65,7 +63,7 @@ Public Class Form1
             ' longer runs matching part-way. Digits widened above no longer match [0-9], so they
             ' are not wrapped twice.
             For index = 1 To NumericUpDown_keta.Value
-                Dim str As String = "[^0-9][0-9]{" & index.ToString & "}[^0-9]"
+                Dim str As String = "(?<![0-9])[0-9]{" & index.ToString & "}(?![0-9])"
 
                 Console.WriteLine(str)
 
@@ -79,7 +77,7 @@ Public Class Form1
         ' digits and they get no separator.
         If CheckBox_Money.Checked Then
 
-            Dim re As New Regex("\d{4,}円")
+            Dim re As New Regex("[0-9]{4,}円")
             TextBox2.Text = re.Replace(TextBox2.Text, AddressOf myReplacerMoney)
         End If
 
@@ -90,24 +88,21 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Callers' patterns always give exactly one boundary character on each side, and only the
-    ''' middle part is changed.
+    ''' Callers' patterns check the boundaries without consuming them, so the whole match is changed.
     ''' </summary>
     Public Shared Function myReplacerWide(ByVal m As Match) As String
-        Return m.Value.Substring(0, 1) & _
-               StrConv(m.Value.Substring(1, m.Value.Length - 2), VbStrConv.Wide) & _
-               m.Value.Substring(m.Value.Length - 1, 1)
+        Return StrConv(m.Value, VbStrConv.Wide)
     End Function
 
     ''' <summary>
     ''' Reads GuruIn and GuruOut, so guruSet must have run first.
     ''' </summary>
     Function myReplacerWideGururin(ByVal m As Match) As String
-        Return m.Value.Substring(0, 1) & GuruIn & StrConv(m.Value.Substring(1, m.Value.Length - 2), VbStrConv.Wide) & GuruOut & m.Value.Substring(m.Value.Length - 1, 1)
+        Return GuruIn & StrConv(m.Value, VbStrConv.Wide) & GuruOut
     End Function
 
     Function myReplacerGururin(ByVal m As Match) As String
-        Return m.Value.Substring(0, 1) & GuruIn & m.Value.Substring(1, m.Value.Length - 2) & GuruOut & m.Value.Substring(m.Value.Length - 1, 1)
+        Return GuruIn & m.Value & GuruOut
     End Function
 
     Function myReplacerMoney(ByVal m As Match) As String
@@ -200,7 +195,7 @@ Public Class Form1
     Sub Alpha_GO()
 
         If CheckBox_1Alpha.Checked Then
-            Dim re As New Regex("[^A-Za-z][A-Za-z][^A-Za-z]")
+            Dim re As New Regex("(?<![A-Za-z])[A-Za-z](?![A-Za-z])")
             If CheckBox_1AlphaGuru.Checked Then
                 TextBox2.Text = re.Replace(TextBox2.Text, AddressOf myReplacerWideGururin)
             Else
@@ -208,7 +203,7 @@ Public Class Form1
             End If
         Else
             If CheckBox_1AlphaGuru.Checked Then
-                Dim re As New Regex("[^A-Za-z][A-Za-z][^A-Za-z]")
+                Dim re As New Regex("(?<![A-Za-z])[A-Za-z](?![A-Za-z])")
                 TextBox2.Text = re.Replace(TextBox2.Text, AddressOf myReplacerGururin)
             End If
         End If
@@ -217,7 +212,7 @@ Public Class Form1
         ' [A-Z].
         If NumericUpDown_Alpha.Value >= 1 Then
             For index = 1 To NumericUpDown_Alpha.Value
-                Dim str As String = "[^A-Za-z][A-Z]{" & index.ToString & "}[^A-Za-z]"
+                Dim str As String = "(?<![A-Za-z])[A-Z]{" & index.ToString & "}(?![A-Za-z])"
 
                 Console.WriteLine(str)
 
@@ -230,7 +225,7 @@ Public Class Form1
         ' its tag.
         If NumericUpDown_ExGuru.Value >= 1 Then
             For index = 1 To NumericUpDown_ExGuru.Value
-                Dim str As String = "[^!?][!?]{" & index.ToString & "}[^!?]"
+                Dim str As String = "(?<![!?])[!?]{" & index.ToString & "}(?![!?])"
 
                 Console.WriteLine(str)
 
@@ -240,7 +235,7 @@ Public Class Form1
         End If
 
         If CheckBox_1Exp.Checked Then
-            Dim re As New Regex("[^!?][!?][^!?]")
+            Dim re As New Regex("(?<![!?])[!?](?![!?])")
             TextBox2.Text = re.Replace(TextBox2.Text, AddressOf myReplacerWide)
         End If
 
