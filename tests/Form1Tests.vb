@@ -101,6 +101,7 @@ Public Class Form1Tests
             form.CheckBox_1Alpha.Checked = True
             form.CheckBox_1AlphaGuru.Checked = False
             form.CheckBox_num1keta.Checked = True
+            form.CheckBox_num1guru.Checked = False
             form.CheckBox_sage.Checked = True
             form.TextBox_SP_Word.Text = "「"
             form.TextBox2.Text = "Aと1"
