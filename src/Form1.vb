@@ -23,10 +23,10 @@ Public Class Form1
 
     Sub Specal_Go()
         If CheckBox_sage.Checked Then
-            ' The user's text goes into the character class unescaped, so ], \, ^ or - in it
-            ' change the pattern. Lines already starting with an ideographic space are skipped, so
-            ' a second run does not indent twice.
-            Dim pattern As String = "^[^　" & TextBox_SP_Word.Text & "]"
+            ' The user's characters are escaped so that ], \, ^, [ or - in them stay plain
+            ' characters of the class. Lines already starting with an ideographic space are
+            ' skipped, so a second run does not indent twice.
+            Dim pattern As String = "^[^　" & Regex.Replace(TextBox_SP_Word.Text, "[\\\[\]^-]", "\$&") & "]"
             TextBox2.Text = Regex.Replace(TextBox2.Text, pattern, "　$&", RegexOptions.Multiline)
         End If
 
