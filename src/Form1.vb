@@ -5,13 +5,13 @@ Public Class Form1
     Dim GuruOut As String
 
     Private Sub TextBox2_DragDrop(sender As Object, e As DragEventArgs) Handles TextBox2.DragDrop
-        Dim o As Object = e.Data.GetData(DataFormats.FileDrop)
-        Dim path As String = o(0)
+        Dim files As Object = e.Data.GetData(DataFormats.FileDrop)
+        Dim path As String = files(0)
         ' Only the first dropped file is read, always decoded as UTF-8.
         Dim sr As New System.IO.StreamReader(path, System.Text.Encoding.GetEncoding("UTF-8"))
 
         TextBox2.Text = sr.ReadToEnd()
-        TextBox1.Text = e.Data.GetData(DataFormats.FileDrop)(0)
+        TextBox1.Text = path
         sr.Close()
     End Sub
 
