@@ -111,7 +111,7 @@ Public Class Form1
         Dim value As Long = Long.Parse(m.Value.Substring(0, m.Value.Length - 1))
         ' "#,0" groups by the current culture, e.g. "1234567円" gives "1,234,567円" where the
         ' separator is a comma.
-        Return (CULng(value)).ToString("#,0") & m.Value.Substring(m.Value.Length - 1, 1)
+        Return value.ToString("#,0") & m.Value.Substring(m.Value.Length - 1, 1)
 
     End Function
 
