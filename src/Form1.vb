@@ -152,10 +152,7 @@ Public Class Form1
         ' Restoring the radio button raises CheckedChanged only when the value changes, so the
         ' tags are set explicitly here.
         guruSet()
-        Dim executingAsm As System.Reflection.Assembly
-        executingAsm = System.Reflection.Assembly.GetExecutingAssembly()
-        Dim version As Version
-        version = executingAsm.GetName().Version
+        Dim version As Version = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version
         Console.WriteLine(version)
         Label8.Text = Label8.Text & " - Version " & version.ToString()
     End Sub
@@ -262,8 +259,7 @@ Public Class Form1
             Console.WriteLine(ofd.FileName)
             TextBox1.Text = ofd.FileName
 
-            Dim path As String = ofd.FileName
-            Dim sr As New System.IO.StreamReader(path, System.Text.Encoding.GetEncoding("UTF-8"))
+            Dim sr As New System.IO.StreamReader(ofd.FileName, System.Text.Encoding.GetEncoding("UTF-8"))
 
             'fileを読んで一気にTextBox2に表示させる
             TextBox2.Text = sr.ReadToEnd()
